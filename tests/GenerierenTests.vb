@@ -16,18 +16,11 @@ Public Class GenerierenTests
     End Function
 
     <Fact>
-    Public Sub Generieren_ErzeugtPasswortMitEingestellterLaenge()
-        Using Formular As Passwort_Generator.Form1 = Anzeigen()
-            Generieren(Formular, 12, Buchstaben & "0123456789" & Formular.tb_Sonderzeichen.Text)
-            Assert.True(Formular.pb_Clipboard.Visible)
-        End Using
-    End Sub
-
-    <Fact>
-    Public Sub Generieren_VerwendetEigeneSonderzeichen()
+    Public Sub Generieren_ErzeugtPasswortMitEingestellterLaengeUndEigenenSonderzeichen()
         Using Formular As Passwort_Generator.Form1 = Anzeigen()
             Formular.tb_Sonderzeichen.Text = "#"
             Assert.Contains("#", Generieren(Formular, 1000, Buchstaben & "0123456789#"))
+            Assert.True(Formular.pb_Clipboard.Visible)
         End Using
     End Sub
 
