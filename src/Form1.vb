@@ -23,12 +23,17 @@ Public Class Form1
         Dim Zufallsbytes(3) As Byte
 
         'Die Anzahl der zu generierenden Zeichen übernehmen
-        AnzahlZeichen = tb_AnzahlZeichen.Text
+        Try
+            AnzahlZeichen = tb_AnzahlZeichen.Text
+        Catch ex As Exception
+            'Keine gültige Zahl: es wird kein Zeichen generiert
+            AnzahlZeichen = 0
+        End Try
 
         'Wird Kleinschreibung verwendet?
         If cb_NurKleinschreibung.Checked = True Then
             'Alle Listen werden in Kleinschreibung angelegt
-            Zeichen = "ABCDEFGHIJKLMNOPQRSTUVWXYZabcdefghijklmnopqrstuvwxyz0123456789".ToLower.ToCharArray
+            Zeichen = "abcdefghijklmnopqrstuvwxyz0123456789".ToCharArray
         Else
             'Alle Listen sind mit Big- und Smallcase
             Zeichen = "ABCDEFGHIJKLMNOPQRSTUVWXYZabcdefghijklmnopqrstuvwxyz0123456789".ToCharArray
@@ -58,6 +63,7 @@ Public Class Form1
             ' with the 62 letters and digits, 1000 Mod 62 = 8 selects "i".
             StrBuil.Append(VerwendeteZeichen(CInt(BitConverter.ToUInt32(Zufallsbytes, 0) Mod CUInt(VerwendeteZeichen.Count))))
         Next
+        Random.Dispose()
 
         'Das generierte Passwort ist im Textfeld angekommen;)
         tb_Ausgabe.Text = StrBuil.ToString()
@@ -89,7 +95,7 @@ Public Class Form1
                 Timer1.Start()
             End If
         Catch ex As Exception
-
+            MessageBox.Show("Das Passwort konnte nicht in die Zwischenablage kopiert werden.")
         End Try
     End Sub
 

@@ -21,6 +21,10 @@ Public Class GenerierenTests
             Formular.tb_Sonderzeichen.Text = "#"
             Assert.Contains("#", Generieren(Formular, 1000, Buchstaben & "0123456789#"))
             Assert.True(Formular.pb_Clipboard.Visible)
+            'Keine Zahl als Länge: kein Absturz, kein Passwort
+            Formular.tb_AnzahlZeichen.Text = "abc"
+            Formular.b_Start.PerformClick()
+            Assert.Equal("", Formular.tb_Ausgabe.Text)
         End Using
     End Sub
 
