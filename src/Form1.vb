@@ -18,7 +18,7 @@ Public Class Form1
         Dim Sonderzeichen() As Char = tb_Sonderzeichen.Text.ToCharArray()
         Dim Zeichen() As Char
         Dim VerwendeteZeichen() As Char
-        Dim Random As New RNGCryptoServiceProvider
+        Dim Zufallsgenerator As New RNGCryptoServiceProvider
         ' Four bytes, because BitConverter.ToUInt32 reads exactly four from offset 0.
         Dim Zufallsbytes(3) As Byte
 
@@ -58,12 +58,12 @@ Public Class Form1
 
         'Das eigentliche Passwort zusammen bauen
         For i As Integer = 1 To AnzahlZeichen
-            Random.GetBytes(Zufallsbytes)
+            Zufallsgenerator.GetBytes(Zufallsbytes)
             ' The 4 random bytes form a 32-bit value whose remainder picks the index. For example,
             ' with the 62 letters and digits, 1000 Mod 62 = 8 selects "i".
             StrBuil.Append(VerwendeteZeichen(CInt(BitConverter.ToUInt32(Zufallsbytes, 0) Mod CUInt(VerwendeteZeichen.Count))))
         Next
-        Random.Dispose()
+        Zufallsgenerator.Dispose()
 
         'Das generierte Passwort ist im Textfeld angekommen;)
         tb_Ausgabe.Text = StrBuil.ToString()
