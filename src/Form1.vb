@@ -60,7 +60,7 @@ Public Class Form1
         For i As Integer = 1 To AnzahlZeichen
             Zufallsgenerator.GetBytes(Zufallsbytes)
             ' The 4 random bytes form a 32-bit value whose remainder picks the index. For example,
-            ' with the 62 letters and digits, 1000 Mod 62 = 8 selects "i".
+            ' with the 62 letters and digits, 1000 Mod 62 = 8 selects "I".
             StrBuil.Append(VerwendeteZeichen(CInt(BitConverter.ToUInt32(Zufallsbytes, 0) Mod CUInt(VerwendeteZeichen.Count))))
         Next
         Zufallsgenerator.Dispose()
